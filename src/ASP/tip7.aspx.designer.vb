@@ -15,15 +15,6 @@ Partial Public Class help_tips_tip7_aspx
     Protected WithEvents Head1 As Global.System.Web.UI.HtmlControls.HtmlHead
 
     '''<summary>
-    '''litHead control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents litHead As Global.System.Web.UI.WebControls.Literal
-
-    '''<summary>
     '''form1 control.
     '''</summary>
     '''<remarks>
