@@ -63,9 +63,10 @@ Public Class Tip7Tests
     <Fact>
     Public Sub PostBackWithMarkupIsRefused()
         Dim response As HttpResponseMessage = PostBack(New Dictionary(Of String, String) From {{"__EVENTTARGET", "NextButton"}, {"__EVENTARGUMENT", "<b>x</b>"}})
+        Dim html As String = response.Content.ReadAsStringAsync().Result
         Assert.Equal(HttpStatusCode.InternalServerError, response.StatusCode)
-        Assert.Contains("potentially dangerous Request.Form value", response.Content.ReadAsStringAsync().Result)
-        Assert.DoesNotContain("Hints & Tips 7 of 14", response.Content.ReadAsStringAsync().Result)
+        Assert.Contains("potentially dangerous Request.Form value", html)
+        Assert.DoesNotContain("Hints & Tips 7 of 14", html)
     End Sub
 
 End Class
