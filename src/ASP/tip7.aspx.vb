@@ -375,12 +375,8 @@ Partial Public Class help_tips_tip7_aspx
         Dim parser As IParserAccessor
         ' A height of 100% only fills the window because the style block gives html, body and form
         ' a height of 100% too.
-        Dim size As New Unit(100.0R, UnitType.Percentage)
-        panel.Width = size
-        ' A new Unit is made for the height; Unit is a value type, so the width set above is not
-        ' affected.
-        size = New Unit(100.0R, UnitType.Percentage)
-        panel.Height = size
+        panel.Width = New Unit(100.0R, UnitType.Percentage)
+        panel.Height = New Unit(100.0R, UnitType.Percentage)
         panel.CssClass = "mainPanel"
         header = __BuildControl__control12()
         parser = panel
